@@ -45,7 +45,7 @@ Partial Class Form1
         Me.total10dollar = New System.Windows.Forms.Label()
         Me.total20dollar = New System.Windows.Forms.Label()
         Me.total50dollar = New System.Windows.Forms.Label()
-        Me.total100dolar = New System.Windows.Forms.Label()
+        Me.total100dollar = New System.Windows.Forms.Label()
         Me.input5cents = New System.Windows.Forms.NumericUpDown()
         Me.input10cents = New System.Windows.Forms.NumericUpDown()
         Me.input20cents = New System.Windows.Forms.NumericUpDown()
@@ -325,17 +325,17 @@ Partial Class Form1
         Me.total50dollar.TabIndex = 34
         Me.total50dollar.Text = "$ 0.00"
         '
-        'total100dolar
+        'total100dollar
         '
-        Me.total100dolar.AutoSize = True
-        Me.total100dolar.Font = New System.Drawing.Font("Microsoft Sans Serif", 14.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.total100dolar.ForeColor = System.Drawing.Color.Blue
-        Me.total100dolar.Location = New System.Drawing.Point(520, 302)
-        Me.total100dolar.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
-        Me.total100dolar.Name = "total100dolar"
-        Me.total100dolar.Size = New System.Drawing.Size(77, 29)
-        Me.total100dolar.TabIndex = 35
-        Me.total100dolar.Text = "$ 0.00"
+        Me.total100dollar.AutoSize = True
+        Me.total100dollar.Font = New System.Drawing.Font("Microsoft Sans Serif", 14.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.total100dollar.ForeColor = System.Drawing.Color.Blue
+        Me.total100dollar.Location = New System.Drawing.Point(520, 302)
+        Me.total100dollar.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
+        Me.total100dollar.Name = "total100dollar"
+        Me.total100dollar.Size = New System.Drawing.Size(77, 29)
+        Me.total100dollar.TabIndex = 35
+        Me.total100dollar.Text = "$ 0.00"
         '
         'input5cents
         '
@@ -487,7 +487,7 @@ Partial Class Form1
         Me.Controls.Add(Me.input20cents)
         Me.Controls.Add(Me.input10cents)
         Me.Controls.Add(Me.input5cents)
-        Me.Controls.Add(Me.total100dolar)
+        Me.Controls.Add(Me.total100dollar)
         Me.Controls.Add(Me.total50dollar)
         Me.Controls.Add(Me.total20dollar)
         Me.Controls.Add(Me.total10dollar)
@@ -551,7 +551,7 @@ Partial Class Form1
     Friend WithEvents total10dollar As System.Windows.Forms.Label
     Friend WithEvents total20dollar As System.Windows.Forms.Label
     Friend WithEvents total50dollar As System.Windows.Forms.Label
-    Friend WithEvents total100dolar As System.Windows.Forms.Label
+    Friend WithEvents total100dollar As System.Windows.Forms.Label
     Friend WithEvents input5cents As System.Windows.Forms.NumericUpDown
     Friend WithEvents input10cents As System.Windows.Forms.NumericUpDown
     Friend WithEvents input20cents As System.Windows.Forms.NumericUpDown

@@ -77,7 +77,7 @@ Public Class Form1
 
     Private Sub input100dollar_ValueChanged(sender As Object, e As EventArgs) Handles input100dollar.ValueChanged
         'Calculate the value of the input and display in the appropriate total field
-        total100dolar.Text = Format(Convert.ToDouble(input100dollar.Value) * 100.0, "$ 0.00")
+        total100dollar.Text = Format(Convert.ToDouble(input100dollar.Value) * 100.0, "$ 0.00")
         'Calculate the Grand Total
         CalculateTotal()
     End Sub

@@ -11,7 +11,7 @@ Public Class Form1Tests
         ("input1dollar", "total1dollar", 1D), ("input2dollar", "total2dollar", 2D),
         ("input5dollar", "total5dollar", 5D), ("input10dollar", "total10dollar", 10D),
         ("input20dollar", "total20dollar", 20D), ("input50dollar", "total50dollar", 50D),
-        ("input100dollar", "total100dolar", 100D)}
+        ("input100dollar", "total100dollar", 100D)}
 
     Private ReadOnly form As Form1
 
@@ -59,7 +59,7 @@ Public Class Form1Tests
         Count("input5cents").UpButton()
         Count("input100dollar").Value = 1
 
-        Assert.Equal("$ 100.00", Shown("total100dolar"))
+        Assert.Equal("$ 100.00", Shown("total100dollar"))
         Assert.Equal("$ 0.30", Shown("total10cents"))
         Assert.Equal("$ 0.05", Shown("total5cents"))
         Assert.Equal("$ 100.35", Shown("lblGrandTotal"))
