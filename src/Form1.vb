@@ -13,71 +13,71 @@ Public Class Form1
     ''' </summary>
     Private Sub input5cents_ValueChanged(sender As Object, e As EventArgs) Handles input5cents.ValueChanged
         'Calculate the value of the input and display in the appropriate total field
-        total5cents.Text = Format(Convert.ToDouble(input5cents.Value) * 0.05, "$ 0.00")
+        total5cents.Text = Format(input5cents.Value * 0.05, "$ 0.00")
         'Calculate the Grand Total
         CalculateTotal()
     End Sub
     Private Sub input10cents_ValueChanged(sender As Object, e As EventArgs) Handles input10cents.ValueChanged
         'Calculate the value of the input and display in the appropriate total field
-        total10cents.Text = Format(Convert.ToDouble(input10cents.Value) * 0.1, "$ 0.00")
+        total10cents.Text = Format(input10cents.Value * 0.1, "$ 0.00")
         'Calculate the Grand Total
         CalculateTotal()
     End Sub
     Private Sub input20cents_ValueChanged(sender As Object, e As EventArgs) Handles input20cents.ValueChanged
         'Calculate the value of the input and display in the appropriate total field
-        total20cents.Text = Format(Convert.ToDouble(input20cents.Value) * 0.2, "$ 0.00")
+        total20cents.Text = Format(input20cents.Value * 0.2, "$ 0.00")
         'Calculate the Grand Total
         CalculateTotal()
     End Sub
     Private Sub input50cents_ValueChanged(sender As Object, e As EventArgs) Handles input50cents.ValueChanged
         'Calculate the value of the input and display in the appropriate total field
-        total50cents.Text = Format(Convert.ToDouble(input50cents.Value) * 0.5, "$ 0.00")
+        total50cents.Text = Format(input50cents.Value * 0.5, "$ 0.00")
         'Calculate the Grand Total
         CalculateTotal()
     End Sub
     Private Sub input1dollar_ValueChanged(sender As Object, e As EventArgs) Handles input1dollar.ValueChanged
         'Calculate the value of the input and display in the appropriate total field
-        total1dollar.Text = Format(Convert.ToDouble(input1dollar.Value) * 1.0, "$ 0.00")
+        total1dollar.Text = Format(input1dollar.Value * 1.0, "$ 0.00")
         'Calculate the Grand Total
         CalculateTotal()
     End Sub
     Private Sub input2dollar_ValueChanged(sender As Object, e As EventArgs) Handles input2dollar.ValueChanged
         'Calculate the value of the input and display in the appropriate total field
-        total2dollar.Text = Format(Convert.ToDouble(input2dollar.Value) * 2.0, "$ 0.00")
+        total2dollar.Text = Format(input2dollar.Value * 2.0, "$ 0.00")
         'Calculate the Grand Total
         CalculateTotal()
     End Sub
     Private Sub input5dollar_ValueChanged(sender As Object, e As EventArgs) Handles input5dollar.ValueChanged
         'Calculate the value of the input and display in the appropriate total field
-        total5dollar.Text = Format(Convert.ToDouble(input5dollar.Value) * 5.0, "$ 0.00")
+        total5dollar.Text = Format(input5dollar.Value * 5.0, "$ 0.00")
         'Calculate the Grand Total
         CalculateTotal()
     End Sub
 
     Private Sub input10dollar_ValueChanged(sender As Object, e As EventArgs) Handles input10dollar.ValueChanged
         'Calculate the value of the input and display in the appropriate total field
-        total10dollar.Text = Format(Convert.ToDouble(input10dollar.Value) * 10.0, "$ 0.00")
+        total10dollar.Text = Format(input10dollar.Value * 10.0, "$ 0.00")
         'Calculate the Grand Total
         CalculateTotal()
     End Sub
 
     Private Sub input20dollar_ValueChanged(sender As Object, e As EventArgs) Handles input20dollar.ValueChanged
         'Calculate the value of the input and display in the appropriate total field
-        total20dollar.Text = Format(Convert.ToDouble(input20dollar.Value) * 20.0, "$ 0.00")
+        total20dollar.Text = Format(input20dollar.Value * 20.0, "$ 0.00")
         'Calculate the Grand Total
         CalculateTotal()
     End Sub
 
     Private Sub input50dollar_ValueChanged(sender As Object, e As EventArgs) Handles input50dollar.ValueChanged
         'Calculate the value of the input and display in the appropriate total field
-        total50dollar.Text = Format(Convert.ToDouble(input50dollar.Value) * 50.0, "$ 0.00")
+        total50dollar.Text = Format(input50dollar.Value * 50.0, "$ 0.00")
         'Calculate the Grand Total
         CalculateTotal()
     End Sub
 
     Private Sub input100dollar_ValueChanged(sender As Object, e As EventArgs) Handles input100dollar.ValueChanged
         'Calculate the value of the input and display in the appropriate total field
-        total100dollar.Text = Format(Convert.ToDouble(input100dollar.Value) * 100.0, "$ 0.00")
+        total100dollar.Text = Format(input100dollar.Value * 100.0, "$ 0.00")
         'Calculate the Grand Total
         CalculateTotal()
     End Sub
@@ -91,17 +91,17 @@ Public Class Form1
     Private Sub CalculateTotal()
         Dim total As Double = 0
 
-        total += Convert.ToDouble(input5cents.Value) * 0.05
-        total += Convert.ToDouble(input10cents.Value) * 0.1
-        total += Convert.ToDouble(input20cents.Value) * 0.2
-        total += Convert.ToDouble(input50cents.Value) * 0.5
-        total += Convert.ToDouble(input1dollar.Value) * 1.0
-        total += Convert.ToDouble(input2dollar.Value) * 2.0
-        total += Convert.ToDouble(input5dollar.Value) * 5.0
-        total += Convert.ToDouble(input10dollar.Value) * 10.0
-        total += Convert.ToDouble(input20dollar.Value) * 20.0
-        total += Convert.ToDouble(input50dollar.Value) * 50.0
-        total += Convert.ToDouble(input100dollar.Value) * 100.0
+        total += input5cents.Value * 0.05
+        total += input10cents.Value * 0.1
+        total += input20cents.Value * 0.2
+        total += input50cents.Value * 0.5
+        total += input1dollar.Value * 1.0
+        total += input2dollar.Value * 2.0
+        total += input5dollar.Value * 5.0
+        total += input10dollar.Value * 10.0
+        total += input20dollar.Value * 20.0
+        total += input50dollar.Value * 50.0
+        total += input100dollar.Value * 100.0
 
         ' Values are doubles, so 3 × 0.1 gives 0.30000000000000004, which the two-decimal format
         ' shows as "$ 0.30". The dollar sign is literal text, while the decimal separator follows
